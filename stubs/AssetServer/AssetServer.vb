@@ -1,5 +1,6 @@
 ' Stand-in for the asset server, which is not rebuilt: it holds the assets of an assets file, one
-' a line, with its folder, name and value separated by tabs; the folder may be empty.
+' a line, with its folder, name and value separated by tabs; the folder may be empty. Blank lines
+' are skipped.
 
 Public Class AssetServer
 
@@ -10,7 +11,7 @@ Public Class AssetServer
     ''' </summary>
     Public Sub New(Optional assetsFile As String = Nothing)
         If assetsFile Is Nothing Then Return
-        For Each line In File.ReadAllLines(assetsFile)
+        For Each line In File.ReadAllLines(assetsFile).Where(Function(text) text <> "")
             Dim fields = line.Split({ControlChars.Tab}, 3)
             assets((fields(0), fields(1))) = fields(2)
         Next

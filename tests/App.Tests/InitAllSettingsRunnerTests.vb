@@ -55,7 +55,7 @@ Public Class InitAllSettingsRunnerTests
             {New String() {" MailUser ", "robot@example.org"}, New String() {Nothing, "no name"}},
             {New String() {"MaxRetryNumber", "3"}},
             {New String() {"MailPassword", "Mail_Password", "Shared"}, New String() {"ApiKey", "Api_Key", Nothing}})
-        Dim assets = AssetsFile("Shared" & vbTab & "Mail_Password" & vbTab & "secret", vbTab & "Api_Key" & vbTab & "key-123")
+        Dim assets = AssetsFile("Shared" & vbTab & "Mail_Password" & vbTab & "secret", "", vbTab & "Api_Key" & vbTab & "key-123")
 
         Dim result = Start(config, assets)
 
