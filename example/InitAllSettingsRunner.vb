@@ -66,12 +66,14 @@ Public Module InitAllSettingsRunner
 
     ''' <summary>
     ''' Reads a sheet of the workbook into a table whose columns are named by the sheet's first row.
-    ''' An empty cell gives DBNull.
+    ''' An empty cell gives DBNull, and an empty sheet a table with no columns.
     ''' </summary>
     Function ReadSheet(workbookFile As String, sheetName As String) As DataTable
         Dim table As New DataTable(sheetName)
         Using workbook As New XLWorkbook(workbookFile)
-            Dim rows = workbook.Worksheet(sheetName).RangeUsed().Rows()
+            Dim used = workbook.Worksheet(sheetName).RangeUsed()
+            If used Is Nothing Then Return table
+            Dim rows = used.Rows()
             Dim header = rows.First()
             For column = 1 To header.CellCount()
                 table.Columns.Add(header.Cell(column).GetString())

@@ -23,6 +23,7 @@ Public Class InitAllSettingsRunnerTests
 
     Private Shared Sub AddSheet(book As XLWorkbook, name As String, columns As String(), rows As String()())
         Dim sheet = book.Worksheets.Add(name)
+        If rows Is Nothing Then Return
         For Each line In {columns}.Concat(rows).Select(Function(cells, index) (cells, index))
             For column = 0 To line.cells.Length - 1
                 If line.cells(column) IsNot Nothing Then sheet.Cell(line.index + 1, column + 1).SetValue(line.cells(column))
@@ -66,7 +67,7 @@ Public Class InitAllSettingsRunnerTests
 
     <Fact>
     Sub AMissingAssetStopsTheRunUnlessItsRowHasNoName()
-        Dim config = Workbook({}, {},
+        Dim config = Workbook({}, Nothing,
             {New String() {" ", "Unnamed_Asset", "Shared"}, New String() {"MailPassword", "Mail_Password", "Shared"}})
         Dim assets = AssetsFile("Other" & vbTab & "Mail_Password" & vbTab & "secret")
 
